@@ -114,4 +114,26 @@ Public Class Class1
             DriveType = dinfo.VolumeLabel & " (" & dinfo.Name.Substring(0, 2) & ")"
         End If
     End Sub
+
+    ''' <summary>
+    ''' Lists in Form1.FlowPanel2 one button for each file of Folder with that extension, then
+    ''' shows the list and lblMore again, which the callers hide.
+    ''' </summary>
+    Sub Shortcut(ByVal Folder As IO.DirectoryInfo, ByVal Extension As String)
+        Form1.FlowPanel2.Controls.Clear()
+        For Each Finfo As IO.FileInfo In Folder.GetFiles("*" & Extension)
+            Dim Link As New VelviRio.SuperLabel
+            Link.Title = System.IO.Path.GetFileNameWithoutExtension(Finfo.FullName)
+            Link.Info = ""
+            Link.Tag = Finfo.FullName
+            AddHandler Link.Clicked, AddressOf Link_Clicked
+            Form1.FlowPanel2.Controls.Add(Link)
+        Next
+        Form1.FlowPanel2.Visible = True
+        Form1.lblMore.Visible = True
+    End Sub
+
+    Private Sub Link_Clicked(ByVal sender As Object, ByVal e As System.EventArgs)
+        Process.Start("explorer.exe", """" & sender.Tag & """")
+    End Sub
 End Class
