@@ -15,6 +15,29 @@ Module MenuTests
         Return String.Join(",", Menu.FlowPanel2.Controls.Cast(Of VelviRio.SuperLabel).Select(Function(Link) Link.Title).OrderBy(Function(Title) Title))
     End Function
 
+    Private ReadOnly Explorer As String = IO.Path.Combine(Root, "explorer.exe")
+
+    ''' <summary>
+    ''' Puts first on PATH an explorer.exe that writes the path it is given to explorer.exe.opened.
+    ''' </summary>
+    Private Sub RecordOpening()
+        IO.File.WriteAllText(Explorer, "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > ""$0.new"" && mv ""$0.new"" ""$0.opened""" & vbLf)
+        Process.Start("chmod", "+x """ & Explorer & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Root & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
+    Private Function Opened() As String
+        For Wait As Integer = 1 To 100
+            If IO.File.Exists(Explorer & ".opened") Then
+                Dim Path As String = IO.File.ReadAllText(Explorer & ".opened").Replace("\", "/")
+                IO.File.Delete(Explorer & ".opened")
+                Return Path
+            End If
+            Threading.Thread.Sleep(50)
+        Next
+        Return "nothing"
+    End Function
+
     Private Sub Write(ByVal Folder As String, ByVal Name As String)
         IO.Directory.CreateDirectory(IO.Path.Combine(Root, "Applications", Folder))
         IO.File.WriteAllText(IO.Path.Combine(Root, "Applications", Folder, Name), "")
@@ -55,5 +78,47 @@ Module MenuTests
         Call New iPortable.Class1().LoadImages(Options)
         Check(Menu.BackgroundImage IsNot Nothing AndAlso Menu.lblMore.Photo.Size = New Size(20, 24), "pictures not loaded")
         Check(Menu.lblUser.Image IsNot Nothing AndAlso Menu.lblUser.Image.Width = 48, "personal picture not loaded")
+    End Sub
+
+    Public Sub AddProgramSavesShortcutAndListsIt()
+        Menu.AddProgramToolStripMenuItem.PerformClick()
+        Dim Add As iPortable.Form2 = iPortable.My.MyProject.Forms.Form2
+        Add.tBox_Name.Text = "Bc"
+        Add.tBox_Path.Text = "/usr/bin/bc"
+        Add.Button1.PerformClick()
+        Check(IO.File.ReadAllText(IO.Path.Combine(Root, "Applications", "_Shortcut", "Bc.lnk")) = "[InternetShortcut]" & vbCrLf & "URL=/usr/bin/bc" & vbCrLf & "IconFile=/usr/bin/bc" & vbCrLf, "Bc.lnk not written")
+        Check(Titles() = "Bc,Calc", "programs listed: " & Titles())
+        Menu.FlowPanel2.Tag = "Links"
+        Menu.AddProgramToolStripMenuItem.PerformClick()
+        iPortable.My.MyProject.Forms.Form2.tBox_Name.Text = "Dc"
+        iPortable.My.MyProject.Forms.Form2.Button1.PerformClick()
+        Menu.FlowPanel2.Tag = Nothing
+        Check(IO.File.Exists(IO.Path.Combine(Root, "Applications", "_Shortcut", "Dc.lnk")) AndAlso Titles() = "Bc,Calc", "list changed under the favorites: " & Titles())
+    End Sub
+
+    Public Sub AddFavoriteSavesUrlAndListsItUnderFavorites()
+        Menu.AddFavoriteToolStripMenuItem.PerformClick()
+        iPortable.My.MyProject.Forms.Form3.tBox_Name.Text = "Docs"
+        iPortable.My.MyProject.Forms.Form3.tBox_URL.Text = "http://localhost/docs"
+        iPortable.My.MyProject.Forms.Form3.Button1.PerformClick()
+        Check(IO.File.ReadAllText(IO.Path.Combine(Root, "Applications", "_Links", "Docs.url")) = "[InternetShortcut]" & vbCrLf & "URL=http://localhost/docs" & vbCrLf, "Docs.url not written")
+        Check(Titles() = "Bc,Calc", "programs list changed: " & Titles())
+        Menu.lblMore.SuperLabel_Click(Nothing, EventArgs.Empty)
+        Menu.AddFavoriteToolStripMenuItem.PerformClick()
+        iPortable.My.MyProject.Forms.Form3.tBox_Name.Text = "News"
+        iPortable.My.MyProject.Forms.Form3.Button1.PerformClick()
+        Check(Titles() = "Docs,News,Site", "favorites listed: " & Titles())
+        Menu.lblMore.SuperLabel_Click(Nothing, EventArgs.Empty)
+    End Sub
+
+    Public Sub ButtonsAndEntriesOpenThroughExplorer()
+        RecordOpening()
+        Menu.lblMusic.SuperLabel_Click(Nothing, EventArgs.Empty)
+        Dim Path As String = Opened()
+        Check(Path = Root & "/Documents/Music", "Music opened " & Path)
+        Dim Calc As VelviRio.SuperLabel = Menu.FlowPanel2.Controls.Cast(Of VelviRio.SuperLabel).First(Function(Link) Link.Title = "Calc")
+        Calc.SuperLabel_Click(Nothing, EventArgs.Empty)
+        Path = Opened()
+        Check(Path = IO.Path.Combine(Root, "Applications", "_Shortcut", "Calc.lnk"), "Calc opened " & Path)
     End Sub
 End Module
