@@ -6,7 +6,7 @@ Module Program
     <STAThread>
     Function Main() As Integer
         Dim Passed, Failed As Integer
-        For Each Group As Type In {GetType(MenuTests)}
+        For Each Group As Type In {GetType(MenuTests), GetType(SuperLabelTests)}
             For Each Test As MethodInfo In Group.GetMethods(BindingFlags.Public Or BindingFlags.Static Or BindingFlags.DeclaredOnly)
                 Try
                     Test.Invoke(Nothing, Nothing)

@@ -135,8 +135,6 @@ Public Class SuperLabel
     End Sub
 
     Private Sub SuperLabel_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MouseLeave, lbl1.MouseLeave, PictureBox1.MouseLeave, lbl2.MouseLeave, fPanel1.MouseLeave, fPanel2.MouseLeave
-        ' After the first hover, lbl1 keeps its own colour instead of inheriting ForeColor, so a
-        ' later TitleColor change reaches the title only at the next mouse leave.
-        lbl1.ForeColor = Me.ForeColor
+        lbl1.ResetForeColor()
     End Sub
 End Class
