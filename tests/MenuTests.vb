@@ -90,23 +90,26 @@ Module MenuTests
         Check(Titles() = "Bc,Calc", "programs listed: " & Titles())
         Menu.FlowPanel2.Tag = "Links"
         Menu.AddProgramToolStripMenuItem.PerformClick()
-        iPortable.My.MyProject.Forms.Form2.tBox_Name.Text = "Dc"
-        iPortable.My.MyProject.Forms.Form2.Button1.PerformClick()
+        Add = iPortable.My.MyProject.Forms.Form2
+        Add.tBox_Name.Text = "Dc"
+        Add.Button1.PerformClick()
         Menu.FlowPanel2.Tag = Nothing
         Check(IO.File.Exists(IO.Path.Combine(Root, "Applications", "_Shortcut", "Dc.lnk")) AndAlso Titles() = "Bc,Calc", "list changed under the favorites: " & Titles())
     End Sub
 
     Public Sub AddFavoriteSavesUrlAndListsItUnderFavorites()
         Menu.AddFavoriteToolStripMenuItem.PerformClick()
-        iPortable.My.MyProject.Forms.Form3.tBox_Name.Text = "Docs"
-        iPortable.My.MyProject.Forms.Form3.tBox_URL.Text = "http://localhost/docs"
-        iPortable.My.MyProject.Forms.Form3.Button1.PerformClick()
+        Dim Add As iPortable.Form3 = iPortable.My.MyProject.Forms.Form3
+        Add.tBox_Name.Text = "Docs"
+        Add.tBox_URL.Text = "http://localhost/docs"
+        Add.Button1.PerformClick()
         Check(IO.File.ReadAllText(IO.Path.Combine(Root, "Applications", "_Links", "Docs.url")) = "[InternetShortcut]" & vbCrLf & "URL=http://localhost/docs" & vbCrLf, "Docs.url not written")
         Check(Titles() = "Bc,Calc", "programs list changed: " & Titles())
         Menu.lblMore.SuperLabel_Click(Nothing, EventArgs.Empty)
         Menu.AddFavoriteToolStripMenuItem.PerformClick()
-        iPortable.My.MyProject.Forms.Form3.tBox_Name.Text = "News"
-        iPortable.My.MyProject.Forms.Form3.Button1.PerformClick()
+        Add = iPortable.My.MyProject.Forms.Form3
+        Add.tBox_Name.Text = "News"
+        Add.Button1.PerformClick()
         Check(Titles() = "Docs,News,Site", "favorites listed: " & Titles())
         Menu.lblMore.SuperLabel_Click(Nothing, EventArgs.Empty)
     End Sub

@@ -15,7 +15,7 @@ Module SuperLabelTests
     End Function
 
     ''' <summary>
-    ''' Raises a mouse event on a part as the mouse would, through Control's own On... method.
+    ''' Raises an event on a part as the mouse would, through Control's own On... method.
     ''' </summary>
     Private Sub Raise(ByVal Target As Control, ByVal Method As String)
         GetType(Control).GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
